@@ -1,0 +1,25 @@
+Public Class DrawingEventHandler
+    Inherits DocumentEventHandler
+    Dim WithEvents IDrawing As SolidWorks.Interop.sldworks.DrawingDoc
+
+    Public Overrides Function Init(ByVal sw As SolidWorks.Interop.sldworks.SldWorks, addin As SwAddin, ByVal model As SolidWorks.Interop.sldworks.ModelDoc2) As Boolean
+        userAddin = addin
+        ' Model must be a drawing document, or this cast fails.
+        IDrawing = CType(model, SolidWorks.Interop.sldworks.DrawingDoc)
+        iDocument = CType(IDrawing, SolidWorks.Interop.sldworks.ModelDoc2)
+        iSwApp = sw
+    End Function
+
+    Public Function DrawingDoc_DestroyNotify() As Integer
+        ' Stop listening once the drawing closes.
+        DetachEventHandlers()
+    End Function
+
+    Public Function DrawingDoc_RegenPostNotify() As Integer
+        ' A new instance on every rebuild, so no state carries over between regenerations.
+        Dim Instance As Passungstabelle
+        Instance = New Passungstabelle
+        Instance.Main(iSwApp, CType(IDrawing, SolidWorks.Interop.sldworks.ModelDoc2))
+        Return 0
+    End Function
+End Class
