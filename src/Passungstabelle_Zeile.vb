@@ -34,9 +34,9 @@ Public Class Passungstabelle_Zeile
     End Function
 
     Public Function Clone() As Object
-        ' The copy shares the same Zeile dictionary, so changing a cell in the copy also
-        ' changes the original row.
-        Return MemberwiseClone()
+        Dim kopie As Passungstabelle_Zeile = CType(MemberwiseClone(), Passungstabelle_Zeile)
+        kopie.Zeile = New Dictionary(Of String, String)(Zeile)
+        Return kopie
     End Function
 
     Public Overloads Function Equals(other As Passungstabelle_Zeile) As Boolean Implements IEquatable(Of Passungstabelle_Zeile).Equals
