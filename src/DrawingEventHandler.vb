@@ -10,16 +10,21 @@ Public Class DrawingEventHandler
         iSwApp = sw
     End Function
 
-    Public Function DrawingDoc_DestroyNotify() As Integer
+    Public Function DrawingDoc_DestroyNotify() As Integer Handles IDrawing.DestroyNotify
         ' Stop listening once the drawing closes.
         DetachEventHandlers()
     End Function
 
-    Public Function DrawingDoc_RegenPostNotify() As Integer
+    Public Function DrawingDoc_RegenPostNotify() As Integer Handles IDrawing.RegenPostNotify
         ' A new instance on every rebuild, so no state carries over between regenerations.
         Dim Instance As Passungstabelle
         Instance = New Passungstabelle
         Instance.Main(iSwApp, CType(IDrawing, SolidWorks.Interop.sldworks.ModelDoc2))
         Return 0
     End Function
+
+    Public Overrides Sub DetachEventHandlers()
+        IDrawing = Nothing
+        MyBase.DetachEventHandlers()
+    End Sub
 End Class
