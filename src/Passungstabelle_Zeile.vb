@@ -48,7 +48,7 @@ Public Class Passungstabelle_Zeile
     End Function
 
     Public Overrides Function GetHashCode() As Integer
-        Dim hashCode As Integer = If(Zeile.Item("Maß") = "0.0", 0, Zeile.Item("Maß").GetHashCode())
+        Dim hashCode As Integer = Convert.ToDouble(Zeile.Item("Maß")).GetHashCode()
         Dim hashPassung As Integer = Zeile.Item("Passung").GetHashCode()
         Return hashCode Xor hashPassung
     End Function

@@ -13,6 +13,7 @@ Public Class Passungstabelle_ZeileTests
         Assert.Equal("9", zeilen(0).Zeile("Maß"))
         Assert.True(Zeile("10", "H7").Equals(Zeile("10.0", "H7")))
         Assert.False(Zeile("10", "H7").Equals(Zeile("10", "g6")))
+        Assert.Single({Zeile("10", "H7"), Zeile("10.0", "H7")}.Distinct())
     End Sub
 
     <Fact>
