@@ -6,7 +6,7 @@ Public Class DrawingEventHandler
         userAddin = addin
         ' Model must be a drawing document, or this cast fails.
         IDrawing = CType(model, SolidWorks.Interop.sldworks.DrawingDoc)
-        iDocument = CType(IDrawing, SolidWorks.Interop.sldworks.ModelDoc2)
+        iDocument = model
         iSwApp = sw
     End Function
 
@@ -17,9 +17,8 @@ Public Class DrawingEventHandler
 
     Public Function DrawingDoc_RegenPostNotify() As Integer Handles IDrawing.RegenPostNotify
         ' A new instance on every rebuild, so no state carries over between regenerations.
-        Dim Instance As Passungstabelle
-        Instance = New Passungstabelle
-        Instance.Main(iSwApp, CType(IDrawing, SolidWorks.Interop.sldworks.ModelDoc2))
+        Dim Instance As New Passungstabelle
+        Instance.Main(iSwApp, iDocument)
         Return 0
     End Function
 
