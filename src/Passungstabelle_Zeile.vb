@@ -44,7 +44,7 @@ Public Class Passungstabelle_Zeile
         ' Sizes compare as numbers, so "10" and "10.0" count as the same size.
         Dim x As Double = Convert.ToDouble(Zeile.Item("Maß"))
         Dim y As Double = Convert.ToDouble(other.Zeile.Item("Maß"))
-        Return If(other Is Nothing, False, If(Me Is other, True, Zeile.Item("Passung").Equals(other.Zeile.Item("Passung")) AndAlso x.Equals(y)))
+        Return Me Is other OrElse (Zeile.Item("Passung").Equals(other.Zeile.Item("Passung")) AndAlso x.Equals(y))
     End Function
 
     Public Overrides Function GetHashCode() As Integer
